@@ -1,7 +1,3 @@
-Imports System.Net.Http
-Imports System.Text.RegularExpressions
-Imports Xunit
-
 Public Class ThemeTests
     Private Shared ReadOnly Site As New HttpClient With {.BaseAddress = New Uri("http://127.0.0.1:8080/maxblox/")}
 
